@@ -1,3 +1,7 @@
+' Under Mono, data sets that write their schemas at the same time in two threads can write them
+' differently (an msdata:DisplayExpression attribute comes and goes), so the classes run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The three ways the typed data sets are saved and loaded: an XML file with its schema,
 ' the XmlSerializer (IXmlSerializable) and the BinaryFormatter (ISerializable, default XML format);
 ' and the check that a copy holds the same rows in every table.
