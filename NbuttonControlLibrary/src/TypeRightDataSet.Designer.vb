@@ -522,7 +522,7 @@ Public Class TypeRightDataSet
             Me.columnbuttonId.AutoIncrementStep = -1
             Me.columnbuttonId.AllowDBNull = false
             Me.columnbuttonId.Unique = true
-            Me.columnbuttonGroup.DefaultValue = CType(-1,Integer)
+            Me.columnbuttonGroup.DefaultValue = -1
             Me.columnbuttonSeq.AllowDBNull = false
             Me.columnbuttonHint.AllowDBNull = false
             Me.columnbuttonHint.DefaultValue = "''"

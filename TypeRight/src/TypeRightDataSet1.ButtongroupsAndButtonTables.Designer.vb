@@ -421,25 +421,25 @@ Partial Public Class TypeRightDataSet1
             Me.columnbuttonId.AutoIncrementSeed = 1
             Me.columnbuttonId.AllowDBNull = false
             Me.columnbuttonId.Unique = true
-            Me.columnbuttonGroup.DefaultValue = CType(-1,Integer)
+            Me.columnbuttonGroup.DefaultValue = -1
             Me.columnbuttonSeq.AllowDBNull = false
             Me.columnbuttonHint.AllowDBNull = false
-            Me.columnbuttonHint.DefaultValue = CType("''",String)
+            Me.columnbuttonHint.DefaultValue = "''"
             Me.columnbuttonHint.MaxLength = 100
             Me.columnbuttonValue.AllowDBNull = false
-            Me.columnbuttonValue.DefaultValue = CType("''",String)
+            Me.columnbuttonValue.DefaultValue = "''"
             Me.columnbuttonValue.MaxLength = 200
             Me.columnbuttonFont.AllowDBNull = false
             Me.columnbuttonFont.MaxLength = 20
             Me.columnbuttonBold.AllowDBNull = false
-            Me.columnbuttonBold.DefaultValue = CType(CType(0,Byte),Byte)
+            Me.columnbuttonBold.DefaultValue = CType(0,Byte)
             Me.columnbuttonFontSize.AllowDBNull = false
             Me.columnbuttonFontSize.DefaultValue = CType(10,Decimal)
             Me.columnbuttonItalic.AllowDBNull = false
             Me.columnbuttonEncrypt.AllowDBNull = false
-            Me.columnbuttonEncrypt.DefaultValue = CType(CType(0,Byte),Byte)
+            Me.columnbuttonEncrypt.DefaultValue = CType(0,Byte)
             Me.columnbuttonText.AllowDBNull = false
-            Me.columnbuttonText.DefaultValue = CType("''",String)
+            Me.columnbuttonText.DefaultValue = "''"
             Me.columnbuttonText.MaxLength = 20
         End Sub
         

@@ -287,16 +287,16 @@ Partial Public Class TypeRightDataSet1
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnpKey}, false))
             Me.columnpKey.AllowDBNull = false
             Me.columnpKey.Unique = true
-            Me.columnpKey.DefaultValue = CType("''",String)
+            Me.columnpKey.DefaultValue = "''"
             Me.columnpKey.MaxLength = 50
             Me.columnpValue.AllowDBNull = false
-            Me.columnpValue.DefaultValue = CType("''",String)
+            Me.columnpValue.DefaultValue = "''"
             Me.columnpValue.MaxLength = 250
             Me.columnpType.AllowDBNull = false
-            Me.columnpType.DefaultValue = CType("''",String)
+            Me.columnpType.DefaultValue = "''"
             Me.columnpType.MaxLength = 10
             Me.columnpGroup.AllowDBNull = false
-            Me.columnpGroup.DefaultValue = CType("''",String)
+            Me.columnpGroup.DefaultValue = "''"
             Me.columnpGroup.MaxLength = 10
         End Sub
         
